@@ -6,6 +6,771 @@ Partial Public Class passwords_templates_edit
     Implements System.Web.SessionState.IRequiresSessionState
 
     '''<summary>
+    '''CustomizeFieldsPage control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents CustomizeFieldsPage As Global.Telerik.Web.UI.RadPageView
+
+    '''<summary>
+    '''HintImage control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents HintImage As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''TitleCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents TitleCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''TitleRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents TitleRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''TitleHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents TitleHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''UserNameCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents UserNameCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''UserNameRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents UserNameRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''UserNameHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents UserNameHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''DescriptionCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents DescriptionCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''DescriptionRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents DescriptionRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''DescriptionHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents DescriptionHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''AccountTypeCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents AccountTypeCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''AccountTypeRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents AccountTypeRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''AccountTypeHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents AccountTypeHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''URLCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents URLCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''URLRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents URLRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''URLHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents URLHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordStrengthCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordStrengthCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordStrengthRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordStrengthRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''PasswordStrengthHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordStrengthHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''ExpiryDateCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents ExpiryDateCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''ExpiryDateRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents ExpiryDateRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''ExpiryDateHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents ExpiryDateHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''NotesCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents NotesCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''NotesRequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents NotesRequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''NotesHideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents NotesHideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''Image18 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents Image18 As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''GenericField1CheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1CheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField1Label control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1Label As Global.System.Web.UI.WebControls.Label
+
+    '''<summary>
+    '''GenericField1Textbox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1Textbox As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''GenericField1RequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField1EncryptCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField1HideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField1HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenField1FieldType control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField1FieldType As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField1PasswordStrengthPolicy control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField1PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField1PasswordGenerator control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField1PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''PasswordField1Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordField1Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''SelectField1Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField1Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''SelectField1Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField1Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''RadioField1Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField1Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''RadioField1Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField1Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''GenericField2CheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2CheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField2Label control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2Label As Global.System.Web.UI.WebControls.Label
+
+    '''<summary>
+    '''GenericField2Textbox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2Textbox As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''GenericField2RequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField2EncryptCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField2HideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField2HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenField2FieldType control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField2FieldType As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField2PasswordStrengthPolicy control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField2PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField2PasswordGenerator control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField2PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''PasswordField2Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordField2Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''SelectField2Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField2Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''SelectField2Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField2Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''RadioField2Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField2Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''RadioField2Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField2Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''GenericField3CheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3CheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField3Label control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3Label As Global.System.Web.UI.WebControls.Label
+
+    '''<summary>
+    '''GenericField3Textbox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3Textbox As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''GenericField3RequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField3EncryptCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField3HideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField3HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenField3FieldType control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField3FieldType As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField3PasswordStrengthPolicy control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField3PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField3PasswordGenerator control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField3PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''PasswordField3Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordField3Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''SelectField3Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField3Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''SelectField3Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField3Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''RadioField3Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField3Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''RadioField3Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField3Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''GenericField4CheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4CheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField4Label control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4Label As Global.System.Web.UI.WebControls.Label
+
+    '''<summary>
+    '''GenericField4Textbox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4Textbox As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''GenericField4RequiredCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField4EncryptCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4EncryptCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenericField4HideColumnCheckBox control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenericField4HideColumnCheckBox As Global.System.Web.UI.WebControls.CheckBox
+
+    '''<summary>
+    '''GenField4FieldType control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField4FieldType As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField4PasswordStrengthPolicy control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField4PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''GenField4PasswordGenerator control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents GenField4PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''PasswordField4Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''SelectField4Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField4Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''SelectField4Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''RadioField4Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField4Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
     '''RadioField4Settings control.
     '''</summary>
     '''<remarks>
@@ -724,5 +1489,50 @@ Partial Public Class passwords_templates_edit
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents GenField10PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
+
+    '''<summary>
+    '''PasswordField10Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents PasswordField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''SelectField10Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField10Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''SelectField10Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents SelectField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+    '''<summary>
+    '''RadioField10Values control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField10Values As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''RadioField10Settings control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents RadioField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
 End Class
