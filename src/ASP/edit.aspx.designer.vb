@@ -801,5 +801,1104 @@ Partial Public Class passwords_templates_edit_aspx
         Return __parsedTemplate
     End Function
 
+    Private Const __cell As String = "</td><td>"
+    Private Const __row As String = "</td></tr><tr><td>"
+
+    Public Sub New()
+        MyBase.New()
+        Me.AppRelativeVirtualPath = "~/passwords/templates/edit.aspx"
+    End Sub
+
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Me.__BuildControlTree(Me)
+    End Sub
+
+    Private Sub __BuildControlTree(ByVal __ctrl As passwords_templates_edit_aspx)
+        Dim __form As New Global.System.Web.UI.HtmlControls.HtmlForm
+        __form.ID = "form1"
+        Dim __formParser As Global.System.Web.UI.IParserAccessor = __form
+        __formParser.AddParsedSubObject(Me.__BuildControlCustomizeFieldsPage())
+
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("<!DOCTYPE html>" & vbLf & "<html><head><title>Customize Fields</title></head><body>"))
+        __parser.AddParsedSubObject(__form)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</body></html>"))
+    End Sub
+
+    Private Function __BuildControl__control361() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("<table><tr><th>Field</th><th>Show</th><th>Required</th><th>Hide Column")
+    End Function
+
+    Private Function __BuildControlHintImage() As Global.System.Web.UI.WebControls.Image
+        Return Me.__CreateControl(Me.HintImage, "HintImage")
+    End Function
+
+    Private Function __BuildControl__control362() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</th></tr><tr><td>Title" & __cell)
+    End Function
+
+    Private Function __BuildControlTitleCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.TitleCheckBox, "TitleCheckBox")
+    End Function
+
+    Private Function __BuildControl__control363() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlTitleRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.TitleRequiredCheckBox, "TitleRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control364() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlTitleHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.TitleHideColumnCheckBox, "TitleHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control365() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "User Name" & __cell)
+    End Function
+
+    Private Function __BuildControlUserNameCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.UserNameCheckBox, "UserNameCheckBox")
+    End Function
+
+    Private Function __BuildControl__control366() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlUserNameRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.UserNameRequiredCheckBox, "UserNameRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control367() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlUserNameHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.UserNameHideColumnCheckBox, "UserNameHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control368() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Description" & __cell)
+    End Function
+
+    Private Function __BuildControlDescriptionCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.DescriptionCheckBox, "DescriptionCheckBox")
+    End Function
+
+    Private Function __BuildControl__control369() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlDescriptionRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.DescriptionRequiredCheckBox, "DescriptionRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control370() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlDescriptionHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.DescriptionHideColumnCheckBox, "DescriptionHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control371() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Account Type" & __cell)
+    End Function
+
+    Private Function __BuildControlAccountTypeCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.AccountTypeCheckBox, "AccountTypeCheckBox")
+    End Function
+
+    Private Function __BuildControl__control372() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlAccountTypeRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.AccountTypeRequiredCheckBox, "AccountTypeRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control373() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlAccountTypeHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.AccountTypeHideColumnCheckBox, "AccountTypeHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control374() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "URL" & __cell)
+    End Function
+
+    Private Function __BuildControlURLCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.URLCheckBox, "URLCheckBox")
+    End Function
+
+    Private Function __BuildControl__control375() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlURLRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.URLRequiredCheckBox, "URLRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control376() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlURLHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.URLHideColumnCheckBox, "URLHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control377() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Password" & __cell)
+    End Function
+
+    Private Function __BuildControlPasswordCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordCheckBox, "PasswordCheckBox")
+    End Function
+
+    Private Function __BuildControl__control378() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordRequiredCheckBox, "PasswordRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control379() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordHideColumnCheckBox, "PasswordHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control380() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Password Strength" & __cell)
+    End Function
+
+    Private Function __BuildControlPasswordStrengthCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordStrengthCheckBox, "PasswordStrengthCheckBox")
+    End Function
+
+    Private Function __BuildControl__control381() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordStrengthRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordStrengthRequiredCheckBox, "PasswordStrengthRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control382() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordStrengthHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.PasswordStrengthHideColumnCheckBox, "PasswordStrengthHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control383() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Expiry Date" & __cell)
+    End Function
+
+    Private Function __BuildControlExpiryDateCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.ExpiryDateCheckBox, "ExpiryDateCheckBox")
+    End Function
+
+    Private Function __BuildControl__control384() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlExpiryDateRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.ExpiryDateRequiredCheckBox, "ExpiryDateRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control385() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlExpiryDateHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.ExpiryDateHideColumnCheckBox, "ExpiryDateHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control386() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row & "Notes" & __cell)
+    End Function
+
+    Private Function __BuildControlNotesCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.NotesCheckBox, "NotesCheckBox")
+    End Function
+
+    Private Function __BuildControl__control387() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlNotesRequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.NotesRequiredCheckBox, "NotesRequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control388() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlNotesHideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.NotesHideColumnCheckBox, "NotesHideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control389() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr><tr><th>Show</th><th>Field</th><th>Name</th><th>Required</th><th>Encrypt</th><th>Hide Column")
+    End Function
+
+    Private Function __BuildControlImage18() As Global.System.Web.UI.WebControls.Image
+        Return Me.__CreateControl(Me.Image18, "Image18")
+    End Function
+
+    Private Function __BuildControl__control390() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</th><th>Type</th><th>Settings</th></tr><tr><td>")
+    End Function
+
+    Private Function __BuildControlGenericField1CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField1CheckBox, "GenericField1CheckBox")
+    End Function
+
+    Private Function __BuildControl__control391() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField1Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField1Label, "GenericField1Label").Text = "Generic Field 1"
+        Return Me.GenericField1Label
+    End Function
+
+    Private Function __BuildControl__control392() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField1Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField1Textbox, "GenericField1Textbox")
+    End Function
+
+    Private Function __BuildControl__control393() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField1RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField1RequiredCheckBox, "GenericField1RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control394() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField1EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField1EncryptCheckBox, "GenericField1EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control395() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField1HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField1HideColumnCheckBox, "GenericField1HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control396() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField1FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField1FieldType, "GenField1FieldType"))
+    End Function
+
+    Private Function __BuildControl__control405() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField1Settings, "PasswordField1Settings", Me.__CreateControl(Me.GenField1PasswordStrengthPolicy, "GenField1PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField1PasswordGenerator, "GenField1PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control415() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField1Settings, "SelectField1Settings", Me.__CreateControl(Me.SelectField1Values, "SelectField1Values"))
+    End Function
+
+    Private Function __BuildControl__control418() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField1Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField1Settings, "RadioField1Settings", Me.__CreateControl(Me.RadioField1Values, "RadioField1Values"))
+    End Function
+
+    Private Function __BuildControl__control421() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField2CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField2CheckBox, "GenericField2CheckBox")
+    End Function
+
+    Private Function __BuildControl__control422() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField2Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField2Label, "GenericField2Label").Text = "Generic Field 2"
+        Return Me.GenericField2Label
+    End Function
+
+    Private Function __BuildControl__control423() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField2Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField2Textbox, "GenericField2Textbox")
+    End Function
+
+    Private Function __BuildControl__control424() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField2RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField2RequiredCheckBox, "GenericField2RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control425() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField2EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField2EncryptCheckBox, "GenericField2EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control426() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField2HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField2HideColumnCheckBox, "GenericField2HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control427() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField2FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField2FieldType, "GenField2FieldType"))
+    End Function
+
+    Private Function __BuildControl__control436() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField2Settings, "PasswordField2Settings", Me.__CreateControl(Me.GenField2PasswordStrengthPolicy, "GenField2PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField2PasswordGenerator, "GenField2PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control446() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField2Settings, "SelectField2Settings", Me.__CreateControl(Me.SelectField2Values, "SelectField2Values"))
+    End Function
+
+    Private Function __BuildControl__control449() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField2Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField2Settings, "RadioField2Settings", Me.__CreateControl(Me.RadioField2Values, "RadioField2Values"))
+    End Function
+
+    Private Function __BuildControl__control452() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField3CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField3CheckBox, "GenericField3CheckBox")
+    End Function
+
+    Private Function __BuildControl__control453() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField3Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField3Label, "GenericField3Label").Text = "Generic Field 3"
+        Return Me.GenericField3Label
+    End Function
+
+    Private Function __BuildControl__control454() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField3Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField3Textbox, "GenericField3Textbox")
+    End Function
+
+    Private Function __BuildControl__control455() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField3RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField3RequiredCheckBox, "GenericField3RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control456() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField3EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField3EncryptCheckBox, "GenericField3EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control457() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField3HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField3HideColumnCheckBox, "GenericField3HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control458() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField3FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField3FieldType, "GenField3FieldType"))
+    End Function
+
+    Private Function __BuildControl__control467() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField3Settings, "PasswordField3Settings", Me.__CreateControl(Me.GenField3PasswordStrengthPolicy, "GenField3PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField3PasswordGenerator, "GenField3PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control477() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField3Settings, "SelectField3Settings", Me.__CreateControl(Me.SelectField3Values, "SelectField3Values"))
+    End Function
+
+    Private Function __BuildControl__control480() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField3Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField3Settings, "RadioField3Settings", Me.__CreateControl(Me.RadioField3Values, "RadioField3Values"))
+    End Function
+
+    Private Function __BuildControl__control483() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField4CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField4CheckBox, "GenericField4CheckBox")
+    End Function
+
+    Private Function __BuildControl__control484() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField4Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField4Label, "GenericField4Label").Text = "Generic Field 4"
+        Return Me.GenericField4Label
+    End Function
+
+    Private Function __BuildControl__control485() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField4Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField4Textbox, "GenericField4Textbox")
+    End Function
+
+    Private Function __BuildControl__control486() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField4RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField4RequiredCheckBox, "GenericField4RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control487() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField4EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField4EncryptCheckBox, "GenericField4EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control488() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField4HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField4HideColumnCheckBox, "GenericField4HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control489() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField4FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField4FieldType, "GenField4FieldType"))
+    End Function
+
+    Private Function __BuildControl__control498() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField4Settings, "PasswordField4Settings", Me.__CreateControl(Me.GenField4PasswordStrengthPolicy, "GenField4PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField4PasswordGenerator, "GenField4PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control508() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField4Settings, "SelectField4Settings", Me.__CreateControl(Me.SelectField4Values, "SelectField4Values"))
+    End Function
+
+    Private Function __BuildControl__control511() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField4Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField4Settings, "RadioField4Settings", Me.__CreateControl(Me.RadioField4Values, "RadioField4Values"))
+    End Function
+
+    Private Function __BuildControl__control514() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField5CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField5CheckBox, "GenericField5CheckBox")
+    End Function
+
+    Private Function __BuildControl__control515() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField5Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField5Label, "GenericField5Label").Text = "Generic Field 5"
+        Return Me.GenericField5Label
+    End Function
+
+    Private Function __BuildControl__control516() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField5Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField5Textbox, "GenericField5Textbox")
+    End Function
+
+    Private Function __BuildControl__control517() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField5RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField5RequiredCheckBox, "GenericField5RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control518() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField5EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField5EncryptCheckBox, "GenericField5EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control519() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField5HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField5HideColumnCheckBox, "GenericField5HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control520() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField5FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField5FieldType, "GenField5FieldType"))
+    End Function
+
+    Private Function __BuildControl__control529() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField5Settings, "PasswordField5Settings", Me.__CreateControl(Me.GenField5PasswordStrengthPolicy, "GenField5PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField5PasswordGenerator, "GenField5PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control539() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField5Settings, "SelectField5Settings", Me.__CreateControl(Me.SelectField5Values, "SelectField5Values"))
+    End Function
+
+    Private Function __BuildControl__control542() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField5Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField5Settings, "RadioField5Settings", Me.__CreateControl(Me.RadioField5Values, "RadioField5Values"))
+    End Function
+
+    Private Function __BuildControl__control545() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField6CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField6CheckBox, "GenericField6CheckBox")
+    End Function
+
+    Private Function __BuildControl__control546() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField6Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField6Label, "GenericField6Label").Text = "Generic Field 6"
+        Return Me.GenericField6Label
+    End Function
+
+    Private Function __BuildControl__control547() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField6Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField6Textbox, "GenericField6Textbox")
+    End Function
+
+    Private Function __BuildControl__control548() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField6RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField6RequiredCheckBox, "GenericField6RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control549() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField6EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField6EncryptCheckBox, "GenericField6EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control550() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField6HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField6HideColumnCheckBox, "GenericField6HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control551() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField6FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField6FieldType, "GenField6FieldType"))
+    End Function
+
+    Private Function __BuildControl__control560() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField6Settings, "PasswordField6Settings", Me.__CreateControl(Me.GenField6PasswordStrengthPolicy, "GenField6PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField6PasswordGenerator, "GenField6PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control570() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField6Settings, "SelectField6Settings", Me.__CreateControl(Me.SelectField6Values, "SelectField6Values"))
+    End Function
+
+    Private Function __BuildControl__control573() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField6Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField6Settings, "RadioField6Settings", Me.__CreateControl(Me.RadioField6Values, "RadioField6Values"))
+    End Function
+
+    Private Function __BuildControl__control576() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField7CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField7CheckBox, "GenericField7CheckBox")
+    End Function
+
+    Private Function __BuildControl__control577() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField7Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField7Label, "GenericField7Label").Text = "Generic Field 7"
+        Return Me.GenericField7Label
+    End Function
+
+    Private Function __BuildControl__control578() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField7Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField7Textbox, "GenericField7Textbox")
+    End Function
+
+    Private Function __BuildControl__control579() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField7RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField7RequiredCheckBox, "GenericField7RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control580() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField7EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField7EncryptCheckBox, "GenericField7EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control581() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField7HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField7HideColumnCheckBox, "GenericField7HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control582() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField7FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField7FieldType, "GenField7FieldType"))
+    End Function
+
+    Private Function __BuildControl__control591() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField7Settings, "PasswordField7Settings", Me.__CreateControl(Me.GenField7PasswordStrengthPolicy, "GenField7PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField7PasswordGenerator, "GenField7PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control601() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField7Settings, "SelectField7Settings", Me.__CreateControl(Me.SelectField7Values, "SelectField7Values"))
+    End Function
+
+    Private Function __BuildControl__control604() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField7Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField7Settings, "RadioField7Settings", Me.__CreateControl(Me.RadioField7Values, "RadioField7Values"))
+    End Function
+
+    Private Function __BuildControl__control607() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField8CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField8CheckBox, "GenericField8CheckBox")
+    End Function
+
+    Private Function __BuildControl__control608() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField8Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField8Label, "GenericField8Label").Text = "Generic Field 8"
+        Return Me.GenericField8Label
+    End Function
+
+    Private Function __BuildControl__control609() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField8Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField8Textbox, "GenericField8Textbox")
+    End Function
+
+    Private Function __BuildControl__control610() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField8RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField8RequiredCheckBox, "GenericField8RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control611() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField8EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField8EncryptCheckBox, "GenericField8EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control612() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField8HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField8HideColumnCheckBox, "GenericField8HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control613() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField8FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField8FieldType, "GenField8FieldType"))
+    End Function
+
+    Private Function __BuildControl__control622() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField8Settings, "PasswordField8Settings", Me.__CreateControl(Me.GenField8PasswordStrengthPolicy, "GenField8PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField8PasswordGenerator, "GenField8PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control632() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField8Settings, "SelectField8Settings", Me.__CreateControl(Me.SelectField8Values, "SelectField8Values"))
+    End Function
+
+    Private Function __BuildControl__control635() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField8Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField8Settings, "RadioField8Settings", Me.__CreateControl(Me.RadioField8Values, "RadioField8Values"))
+    End Function
+
+    Private Function __BuildControl__control638() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField9CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField9CheckBox, "GenericField9CheckBox")
+    End Function
+
+    Private Function __BuildControl__control639() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField9Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField9Label, "GenericField9Label").Text = "Generic Field 9"
+        Return Me.GenericField9Label
+    End Function
+
+    Private Function __BuildControl__control640() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField9Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField9Textbox, "GenericField9Textbox")
+    End Function
+
+    Private Function __BuildControl__control641() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField9RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField9RequiredCheckBox, "GenericField9RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control642() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField9EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField9EncryptCheckBox, "GenericField9EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control643() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField9HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField9HideColumnCheckBox, "GenericField9HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control644() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField9FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField9FieldType, "GenField9FieldType"))
+    End Function
+
+    Private Function __BuildControl__control653() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField9Settings, "PasswordField9Settings", Me.__CreateControl(Me.GenField9PasswordStrengthPolicy, "GenField9PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField9PasswordGenerator, "GenField9PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control663() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField9Settings, "SelectField9Settings", Me.__CreateControl(Me.SelectField9Values, "SelectField9Values"))
+    End Function
+
+    Private Function __BuildControl__control666() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField9Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField9Settings, "RadioField9Settings", Me.__CreateControl(Me.RadioField9Values, "RadioField9Values"))
+    End Function
+
+    Private Function __BuildControl__control669() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__row)
+    End Function
+
+    Private Function __BuildControlGenericField10CheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField10CheckBox, "GenericField10CheckBox")
+    End Function
+
+    Private Function __BuildControl__control670() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField10Label() As Global.System.Web.UI.WebControls.Label
+        Me.__CreateControl(Me.GenericField10Label, "GenericField10Label").Text = "Generic Field 10"
+        Return Me.GenericField10Label
+    End Function
+
+    Private Function __BuildControl__control671() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField10Textbox() As Global.System.Web.UI.WebControls.TextBox
+        Return Me.__CreateControl(Me.GenericField10Textbox, "GenericField10Textbox")
+    End Function
+
+    Private Function __BuildControl__control672() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField10RequiredCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField10RequiredCheckBox, "GenericField10RequiredCheckBox")
+    End Function
+
+    Private Function __BuildControl__control673() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField10EncryptCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField10EncryptCheckBox, "GenericField10EncryptCheckBox")
+    End Function
+
+    Private Function __BuildControl__control674() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenericField10HideColumnCheckBox() As Global.System.Web.UI.WebControls.CheckBox
+        Return Me.__CreateControl(Me.GenericField10HideColumnCheckBox, "GenericField10HideColumnCheckBox")
+    End Function
+
+    Private Function __BuildControl__control675() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlGenField10FieldType() As Global.Telerik.Web.UI.RadComboBox
+        Return Me.__BuildFieldType(Me.__CreateControl(Me.GenField10FieldType, "GenField10FieldType"))
+    End Function
+
+    Private Function __BuildControl__control684() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(__cell)
+    End Function
+
+    Private Function __BuildControlPasswordField10Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.PasswordField10Settings, "PasswordField10Settings", Me.__CreateControl(Me.GenField10PasswordStrengthPolicy, "GenField10PasswordStrengthPolicy"), Me.__CreateControl(Me.GenField10PasswordGenerator, "GenField10PasswordGenerator"))
+    End Function
+
+    Private Function __BuildControl__control694() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlSelectField10Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.SelectField10Settings, "SelectField10Settings", Me.__CreateControl(Me.SelectField10Values, "SelectField10Values"))
+    End Function
+
+    Private Function __BuildControl__control697() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlRadioField10Settings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Return Me.__BuildSettings(Me.RadioField10Settings, "RadioField10Settings", Me.__CreateControl(Me.RadioField10Values, "RadioField10Values"))
+    End Function
+
+    Private Function __BuildControl__control700() As Global.System.Web.UI.LiteralControl
+        Return New Global.System.Web.UI.LiteralControl("</td></tr></table>")
+    End Function
+
+    Private Function __CreateControl(Of T As {Global.System.Web.UI.Control, New})(ByRef field As T, ByVal id As String) As T
+        field = New T()
+        field.ApplyStyleSheetSkin(Me)
+        field.ID = id
+        Return field
+    End Function
+
+    Private Function __BuildFieldType(ByVal list As Global.Telerik.Web.UI.RadComboBox) As Global.Telerik.Web.UI.RadComboBox
+        For Each itemText As String In New String() {"Text", "Password", "Select List", "Radio Buttons"}
+            list.Items.Add(New Global.Telerik.Web.UI.RadComboBoxItem With {.Text = itemText, .Value = itemText})
+        Next
+        Return list
+    End Function
+
+    Private Function __BuildSettings(ByRef panel As Global.System.Web.UI.HtmlControls.HtmlGenericControl, ByVal id As String, ByVal ParamArray children() As Global.System.Web.UI.Control) As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Me.__CreateControl(panel, id).TagName = "div"
+        Dim __parser As Global.System.Web.UI.IParserAccessor = panel
+        For Each child In children
+            __parser.AddParsedSubObject(child)
+        Next
+        Return panel
+    End Function
+
+    Private Sub __PageInspector_SetTraceData(ByVal control As Object, ByVal data As Object, ByVal offset As Integer, ByVal length As Integer, ByVal isLiteral As Boolean)
+        Global.System.Diagnostics.Trace.WriteLine(String.Format("{0}: source offset {1}, length {2}", control, offset, length))
+    End Sub
+
+
 End Class
 End Namespace
