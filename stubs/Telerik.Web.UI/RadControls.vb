@@ -7,9 +7,10 @@ Namespace Telerik.Web.UI
         Inherits Panel
     End Class
 
-    ''' <summary>A drop-down list: a select named by its UniqueID, one option per item, the selected one marked.</summary>
+    ''' <summary>A drop-down list: a select named by its UniqueID, one option per item, the posted one selected.</summary>
     Public Class RadComboBox
         Inherits WebControl
+        Implements IPostBackDataHandler
 
         Public ReadOnly Property Items As New List(Of RadComboBoxItem)
 
@@ -31,6 +32,16 @@ Namespace Telerik.Web.UI
                 writer.WriteEncodedText(item.Text)
                 writer.WriteEndTag("option")
             Next
+        End Sub
+
+        Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            For Each item In Items
+                item.Selected = item.Value = postCollection(postDataKey)
+            Next
+            Return False
+        End Function
+
+        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
     End Class
 

@@ -45,4 +45,19 @@ Public Class EditPageTests
         End Using
     End Function
 
+    <Fact>
+    Public Async Function KeepsThePostedFieldType() As Task
+        Using client As New HttpClient()
+            Dim html = Await client.GetStringAsync(PageUrl)
+            Dim form = Regex.Matches(html, "<input type=""hidden"" name=""(\w+)"" id=""\w+"" value=""([^""]*)""").ToDictionary(Function(m) m.Groups(1).Value, Function(m) WebUtility.HtmlDecode(m.Groups(2).Value))
+            form("GenericField1Textbox") = "PIN"
+            form("GenField1FieldType") = "Password"
+            Dim response = Await client.PostAsync(PageUrl, New FormUrlEncodedContent(form))
+            html = Await response.Content.ReadAsStringAsync()
+            Assert.Contains("value=""PIN"" name=""GenericField1Textbox""", html)
+            Dim types = Regex.Match(html, "<select name=""GenField1FieldType"" id=""GenField1FieldType"">(.*?)</select>", RegexOptions.Singleline).Groups(1).Value
+            Assert.Equal({"Password"}, Regex.Matches(types, "<option value=""([^""]*)"" selected=""selected"">").Select(Function(m) m.Groups(1).Value))
+        End Using
+    End Function
+
 End Class
